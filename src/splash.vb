@@ -15,11 +15,12 @@ Public Class splash
 
     ''' <summary>
     ''' A missing path makes GetAttr raise an error. On Error Resume Next then leaves the default
-    ''' False. Relative names resolve against the current directory.
+    ''' False. Relative names resolve against the current directory, made explicit so that Mono
+    ''' maps the backslashes of a name such as Languages\English.lngx.
     ''' </summary>
     Public Function file_exist(ByVal filename As String) As Boolean
         On Error Resume Next
-        file_exist = (GetAttr(filename) And FileAttribute.Directory) = 0
+        file_exist = (GetAttr(CurDir() & "\" & filename) And FileAttribute.Directory) = 0
     End Function
 
     ''' <summary>
