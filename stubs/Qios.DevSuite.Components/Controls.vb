@@ -30,7 +30,7 @@ Namespace Qios.DevSuite.Components
         Private pending As QTabPage
 
         Public Property PersistGuid As Guid
-        Public ReadOnly Property Appearance As New QAppearance
+        Public Shadows ReadOnly Property Appearance As New QAppearance
         Public ReadOnly Property ColorScheme As New QColorScheme
         Public ReadOnly Property Configuration As New QConfiguration
         Public ReadOnly Property TabStripTopConfiguration As New QConfiguration
