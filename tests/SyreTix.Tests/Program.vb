@@ -1,8 +1,3 @@
-Imports System.Collections.Concurrent
-Imports System.Runtime.ExceptionServices
-Imports System.Threading
-Imports Microsoft.Win32
-
 ''' <summary>
 ''' Runs the program's forms for the tests on one thread with a message loop, as the program
 ''' does: its default form instances belong to the thread that first uses them. The settings
@@ -23,6 +18,8 @@ Module Program
 
     Private Function StartUiThread() As Thread
         Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Store)
+        IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "Languages", "Testish.lngx"),
+            "<Language><Info><Lang>Testish</Lang></Info><Main><Enabled>On duty</Enabled><Selected>Chosen:</Selected></Main></Language>")
         Dim t As New Thread(AddressOf Pump)
         t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
@@ -126,6 +123,26 @@ Module Program
             If menu IsNot Nothing AndAlso FindItem(menu.DropDownItems, title) IsNot Nothing Then Return FindItem(menu.DropDownItems, title)
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>Runs a test against the update-site stand-in serving that version, as the proxy.</summary>
+    Sub WithSite(version As String, test As Action)
+        Dim port = FreePort()
+        Dim site = Process.Start(New ProcessStartInfo("mono", "UpdateSite.exe " & port & " " & version) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Application.StartupPath})
+        Try
+            site.StandardOutput.ReadLine()
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", port)
+            test()
+        Finally
+            site.Kill()
+        End Try
+    End Sub
+
+    Function FreePort() As Integer
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        FreePort = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
     End Function
 
     Function Setting(name As String) As Object

@@ -1,5 +1,3 @@
-Imports Microsoft.Win32
-
 Public Class StartTests
 
     <Fact>
@@ -16,8 +14,6 @@ Public Class StartTests
 
     <Fact>
     Sub AFilledStoreIsReadAndItsThemeAndLanguageApplied()
-        IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "Languages", "Testish.lngx"),
-            "<Language><Main><Enabled>On duty</Enabled><Selected>Chosen:</Selected></Main></Language>")
         Run(Sub()
                 Dim main = StartProgram()
                 Assert.Equal("Testish", Global.SyreTix.publicvars.varlang)
