@@ -215,6 +215,12 @@ Namespace Qios.DevSuite.Components
             ForeColor = text
         End Sub
 
+        ''' <summary>Mono leaves out a text taller than the button less its borders; it is drawn here.</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Font.Height > ClientSize.Height - 8 Then TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, If(Enabled, ForeColor, SystemColors.GrayText), TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
+
         Protected Overrides Sub OnMouseEnter(e As EventArgs)
             hot = True : ApplyTheme()
             MyBase.OnMouseEnter(e)
