@@ -58,6 +58,7 @@ Module Program
                          Catch ex As Exception
                              failure = ExceptionDispatchInfo.Capture(ex)
                          Finally
+                             CloseAll()
                              done.Set()
                          End Try
                      End Sub)
@@ -68,10 +69,7 @@ Module Program
 
     ''' <summary>Closes every form and starts over with the settings given as name, value pairs.</summary>
     Private Sub Reset(settings As String())
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Dispose()
-        Next
-        Forms.main = Nothing : Forms.splash = Nothing : Forms.frmopz = Nothing : Forms.frmabt = Nothing : Forms.frmupdate = Nothing
+        CloseAll()
         Global.SyreTix.publicvars.ext = False
         Global.SyreTix.publicvars.spl = False
         Messages.Clear()
@@ -84,6 +82,19 @@ Module Program
                 key.SetValue(settings(i), settings(i + 1))
             Next
         End If
+    End Sub
+
+    Private Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Forms.main = Nothing : Forms.splash = Nothing : Forms.frmopz = Nothing : Forms.frmabt = Nothing : Forms.frmupdate = Nothing
+        ' Mono finalizes a tray icon left behind by a balloon tip through this thread's loop.
+        Dim collected = Tasks.Task.Run(Sub()
+                                            GC.Collect()
+                                            GC.WaitForPendingFinalizers()
+                                        End Sub)
+        WaitFor(Function() collected.IsCompleted)
     End Sub
 
     ''' <summary>Pumps the message loop until the condition holds; False after the time.</summary>
