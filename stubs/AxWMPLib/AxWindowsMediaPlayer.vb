@@ -1,6 +1,7 @@
 ' Stand-in for the Windows Media Player control. There is no audio device here: it keeps the
 ' media loaded and whether it is playing, reads that out as playState, and draws it on its
-' area of the form. See README.md.
+' area of the form. A WAV file stops playing after its length; other media play until stopped.
+' See README.md.
 Namespace AxWMPLib
 
     Public Class AxWindowsMediaPlayer
@@ -11,6 +12,7 @@ Namespace AxWMPLib
         Private _state As WMPPlayState = WMPPlayState.wmppsUndefined
         Private _enabled As Boolean = True
         Private plays As Integer
+        Private WithEvents ending As New Timer
 
         Public Property OcxState As AxHost.State
 
@@ -28,6 +30,7 @@ Namespace AxWMPLib
             Set(value As String)
                 _url = If(value, "")
                 plays = 0
+                ending.Stop()
                 SetState(If(_url = "", WMPPlayState.wmppsUndefined, WMPPlayState.wmppsReady))
             End Set
         End Property
@@ -51,6 +54,22 @@ Namespace AxWMPLib
             _state = state
             Invalidate()
         End Sub
+
+        Private Sub ending_Tick(sender As Object, e As EventArgs) Handles ending.Tick
+            ending.Stop()
+            SetState(WMPPlayState.wmppsStopped)
+        End Sub
+
+        ''' <summary>The length of a PCM WAV file from its header (byte rate at 28, data from 44); 0 otherwise.</summary>
+        Private Shared Function WaveSeconds(path As String) As Double
+            If Not path.EndsWith(".wav", StringComparison.OrdinalIgnoreCase) OrElse Not IO.File.Exists(path) Then Return 0
+            Using reader As New IO.BinaryReader(IO.File.OpenRead(path))
+                If reader.BaseStream.Length < 44 Then Return 0
+                reader.BaseStream.Seek(28, IO.SeekOrigin.Begin)
+                Dim byteRate As Integer = reader.ReadInt32()
+                Return If(byteRate > 0, (reader.BaseStream.Length - 44) / byteRate, 0)
+            End Using
+        End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -87,9 +106,13 @@ Namespace AxWMPLib
                 If player._url = "" Then Return
                 player.plays += 1
                 player.SetState(WMPPlayState.wmppsPlaying)
+                Dim seconds As Double = WaveSeconds(player._url)
+                player.ending.Stop()
+                If seconds > 0 Then player.ending.Interval = Math.Max(1, CInt(seconds * 1000)) : player.ending.Start()
             End Sub
 
             Public Sub [stop]() Implements IWMPControls.stop
+                player.ending.Stop()
                 If player._url <> "" Then player.SetState(WMPPlayState.wmppsStopped)
             End Sub
         End Class

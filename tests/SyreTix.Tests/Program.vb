@@ -85,16 +85,14 @@ Module Program
     End Sub
 
     Private Sub CloseAll()
+        ' Mono's tray icon finalizer would reach for the display after the tests: hide it now.
+        For Each main In Application.OpenForms.OfType(Of Global.SyreTix.main)().ToList()
+            main.trayicon.Visible = False
+        Next
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
         Forms.main = Nothing : Forms.splash = Nothing : Forms.frmopz = Nothing : Forms.frmabt = Nothing : Forms.frmupdate = Nothing
-        ' Mono finalizes a tray icon left behind by a balloon tip through this thread's loop.
-        Dim collected = Tasks.Task.Run(Sub()
-                                            GC.Collect()
-                                            GC.WaitForPendingFinalizers()
-                                        End Sub)
-        WaitFor(Function() collected.IsCompleted)
     End Sub
 
     ''' <summary>Pumps the message loop until the condition holds; False after the time.</summary>
