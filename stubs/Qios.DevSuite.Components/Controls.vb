@@ -4,12 +4,6 @@ Namespace Qios.DevSuite.Components
 
     Public Class QTabPageChangeEventArgs
         Inherits EventArgs
-
-        Public Sub New(page As QTabPage)
-            Me.Page = page
-        End Sub
-
-        Public ReadOnly Property Page As QTabPage
     End Class
 
     Public Class QTabPage
@@ -60,7 +54,7 @@ Namespace Qios.DevSuite.Components
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            If Not initializing Then RaiseEvent ActivePageChanged(Me, New QTabPageChangeEventArgs(ActiveTabPage))
+            If Not initializing Then RaiseEvent ActivePageChanged(Me, New QTabPageChangeEventArgs)
         End Sub
 
         Friend Sub ApplyTheme() Implements IQThemed.ApplyTheme
