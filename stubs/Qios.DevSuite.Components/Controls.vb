@@ -124,6 +124,7 @@ Namespace Qios.DevSuite.Components
         Inherits QInputBox
 
         Public ReadOnly Property Configuration As New QConfiguration
+        Private ReadOnly list As New ContextMenuStrip
 
         Public Sub New()
             AddHandler AddButton("▼", DockStyle.Right, Me).Click, AddressOf ShowList
@@ -137,7 +138,7 @@ Namespace Qios.DevSuite.Components
         End Sub
 
         Private Sub ShowList()
-            Dim list As New ContextMenuStrip
+            list.Items.Clear()
             For Each item As Object In Items
                 Dim choice As String = item.ToString()
                 list.Items.Add(choice, Nothing, Sub() Text = choice)
