@@ -58,8 +58,9 @@ Namespace Qios.DevSuite.Components
         End Sub
 
         Friend Sub ApplyTheme() Implements IQThemed.ApplyTheme
+            Dim back As Color = ColorScheme.TabControlBackground1.Pick(QColorScheme.Palette(0))
             For Each page As TabPage In TabPages
-                page.BackColor = ColorScheme.TabControlBackground1.Pick(QColorScheme.Palette(0))
+                page.BackColor = back
             Next
         End Sub
     End Class
@@ -103,7 +104,8 @@ Namespace Qios.DevSuite.Components
 
         Public Property SelectedItem As Object
             Get
-                Return If(SelectedIndex < 0, Nothing, Items(SelectedIndex))
+                Dim index As Integer = SelectedIndex
+                Return If(index < 0, Nothing, Items(index))
             End Get
             Set(value As Object)
                 Text = If(value Is Nothing, "", value.ToString())

@@ -195,12 +195,25 @@ Namespace Qios.DevSuite.Components.Ribbon
             Items.Add(closeButton)
         End Sub
 
-        ''' <summary>The caption shows the text of the form it is on.</summary>
+        ''' <summary>The caption shows the text of the form it is on, dimmed while that form is inactive.</summary>
         Protected Overrides Sub OnParentChanged(e As EventArgs)
             MyBase.OnParentChanged(e)
-            If owner IsNot Nothing Then RemoveHandler owner.TextChanged, AddressOf ShowFormText
+            If owner IsNot Nothing Then
+                RemoveHandler owner.TextChanged, AddressOf ShowFormText
+                RemoveHandler owner.Activated, AddressOf ShowActivation
+                RemoveHandler owner.Deactivate, AddressOf ShowActivation
+            End If
             owner = FindForm()
-            If owner IsNot Nothing Then AddHandler owner.TextChanged, AddressOf ShowFormText : ShowFormText(owner, e)
+            If owner IsNot Nothing Then
+                AddHandler owner.TextChanged, AddressOf ShowFormText
+                AddHandler owner.Activated, AddressOf ShowActivation
+                AddHandler owner.Deactivate, AddressOf ShowActivation
+                ShowFormText(owner, e)
+            End If
+        End Sub
+
+        Private Sub ShowActivation(sender As Object, e As EventArgs)
+            ApplyTheme()
         End Sub
 
         Private Sub ShowFormText(sender As Object, e As EventArgs)
@@ -237,16 +250,6 @@ Namespace Qios.DevSuite.Components.Ribbon
         Protected Overrides Sub OnLoad(e As EventArgs)
             ApplyTheme()
             MyBase.OnLoad(e)
-        End Sub
-
-        Protected Overrides Sub OnActivated(e As EventArgs)
-            MyBase.OnActivated(e)
-            ApplyTheme()
-        End Sub
-
-        Protected Overrides Sub OnDeactivate(e As EventArgs)
-            MyBase.OnDeactivate(e)
-            ApplyTheme()
         End Sub
 
         Friend Sub ApplyTheme()

@@ -129,7 +129,8 @@ Module Program
         For Each item As ToolStripItem In items
             If item.Text = title OrElse item.ToolTipText = title Then Return item
             Dim menu = TryCast(item, ToolStripDropDownItem)
-            If menu IsNot Nothing AndAlso FindItem(menu.DropDownItems, title) IsNot Nothing Then Return FindItem(menu.DropDownItems, title)
+            Dim found = If(menu Is Nothing, Nothing, FindItem(menu.DropDownItems, title))
+            If found IsNot Nothing Then Return found
         Next
         Return Nothing
     End Function
