@@ -70,6 +70,7 @@ Partial Public Class main
             ' adds nothing that needs disposing.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
+                trayicon.Dispose()
             End If
         Finally
             MyBase.Dispose(disposing)

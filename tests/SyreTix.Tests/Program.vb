@@ -85,10 +85,6 @@ Module Program
     End Sub
 
     Private Sub CloseAll()
-        ' Mono's tray icon finalizer would reach for the display after the tests: hide it now.
-        For Each main In Application.OpenForms.OfType(Of Global.SyreTix.main)().ToList()
-            main.trayicon.Visible = False
-        Next
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next

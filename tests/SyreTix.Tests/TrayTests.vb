@@ -26,9 +26,11 @@ Public Class TrayTests
                 Dim main = StartProgram()
                 Choose(main.QRibbonCaption1.Items, "Informations")
                 Assert.NotNull(Open(Of Global.SyreTix.frmabt)())
+                Dim released = False
+                AddHandler main.trayicon.Disposed, Sub() released = True
                 If fromTray Then main.traymnuexit.PerformClick() Else Choose(main.QRibbonCaption1.Items, "Exit")
                 Assert.True(WaitFor(Function() Application.OpenForms.Count = 0))
-                Assert.True(main.IsDisposed)
+                Assert.True(main.IsDisposed And released)
             End Sub)
     End Sub
 
