@@ -67,9 +67,8 @@ Module Program
         If failure IsNot Nothing Then failure.Throw()
     End Sub
 
-    ''' <summary>Closes every form and starts over with the settings given as name, value pairs.</summary>
+    ''' <summary>Starts over, every form closed by the test before, with the settings given as name, value pairs.</summary>
     Private Sub Reset(settings As String())
-        CloseAll()
         Global.SyreTix.publicvars.ext = False
         Global.SyreTix.publicvars.spl = False
         Messages.Clear()
