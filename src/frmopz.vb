@@ -124,9 +124,8 @@ Public Class frmopz
 
     Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnok.Click
 
-        ' Writing under LocalMachine needs write access to that hive, and the Settings key must
-        ' already exist.
-        Key(0) = Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
+        ' The Settings key under CurrentUser must already exist.
+        Key(0) = Registry.CurrentUser.OpenSubKey("SOFTWARE", True)
         Key(1) = Key(0).OpenSubKey("ZENNELIX Alarm after CountDown", True)
         Key(2) = Key(1).OpenSubKey("Settings", True)
 
@@ -154,6 +153,7 @@ Public Class frmopz
             publicvars.ext = True
             main.Close()
         End If
+        Key(2).Close() : Key(1).Close() : Key(0).Close()
 
         ' The shortcut is only created or deleted when the checkbox differs from what is on disk.
         startup_exist()

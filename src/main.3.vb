@@ -79,9 +79,9 @@ Partial Public Class main
     End Sub
 
     Private Sub main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' ext is set only by the exit menu items. Every other close hides the window to the tray
-        ' instead.
-        If ext = True Then 'Exit from menu
+        ' ext is set only by the exit menu items. Every other close by the user hides the window to
+        ' the tray instead; a close by the system, such as a shutdown, goes ahead.
+        If ext = True Or e.CloseReason <> CloseReason.UserClosing Then 'Exit from menu
             ' Errors from closing the secondary forms are skipped so the exit still finishes.
             On Error Resume Next
             frmabt.Close()
@@ -182,7 +182,7 @@ Partial Public Class main
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        current = TimeString
+        current = Now
         ' With On Error Resume Next, text in the up/down boxes that is not a number makes the
         ' range checks below skip silently.
         On Error Resume Next
@@ -232,7 +232,9 @@ Partial Public Class main
                 s(tabsel).Text = 0
             End If
         Else
-            ' Turning a countdown off silences its sound and marks it as not started.
+            ' Turning a countdown off silences its sound, stops its timer and marks it as not
+            ' started.
+            t(tabsel).Enabled = False
             mp(tabsel).Ctlcontrols.stop()
             mp(tabsel).Ctlenabled = False
             status.Text = lstatus + " " + ldisabled
@@ -256,21 +258,22 @@ Partial Public Class main
     End Sub
 
     Private Sub btnstart_ItemActivating(ByVal sender As Object, ByVal e As Qios.DevSuite.Components.QCompositeCancelEventArgs) Handles btnstart.ItemActivating
-        ' At least one of hours, minutes or seconds must be non-zero, and a sound must be chosen,
-        ' before the countdown starts.
-        If s(tabsel).Text = 0 And m(tabsel).Text = 0 And h(tabsel).Text = 0 Then
+        ' At least one of hours, minutes or seconds must be non-zero (Val reads an empty box as 0),
+        ' and a sound must be chosen, before the countdown starts.
+        If Val(s(tabsel).Text) = 0 And Val(m(tabsel).Text) = 0 And Val(h(tabsel).Text) = 0 Then
             MsgBox(ltime, MsgBoxStyle.Exclamation) 'make sure that at least one number is setted
         ElseIf soundurl(tabsel) = "" Then
             MsgBox(lselectsound, MsgBoxStyle.Exclamation) 'make sure that the tab has a sound selected
         Else
             started(tabsel) = True
+            nloop(tabsel) = 0
             ' The countdown end is the current time plus the entered seconds, minutes and hours.
             ' For example, 14:05:30 plus 0h 1m 30s gives 14:07:00.
-            cd(tabsel) = current.AddSeconds(s(tabsel).Text).AddMinutes(m(tabsel).Text).AddHours(h(tabsel).Text) 'set the CountDown value
-            ' The bar range uses the clock time with colons removed, for example 14:05:30 becomes
-            ' 140530. A countdown of 1 minute 30 seconds gives Minimum 140530 and Maximum 140700.
-            pb(tabsel).Minimum = current.ToLongTimeString.Replace(":", "") 'set progressbar minimum
-            pb(tabsel).Maximum = cd(tabsel).ToLongTimeString.Replace(":", "") 'set progressbar maximum
+            cd(tabsel) = current.AddSeconds(Val(s(tabsel).Text)).AddMinutes(Val(m(tabsel).Text)).AddHours(Val(h(tabsel).Text)) 'set the CountDown value
+            ' The bar range is in seconds from the start of the day, for example 14:05:30 gives
+            ' 50730. A countdown of 1 minute 30 seconds gives Minimum 50730 and Maximum 50820.
+            pb(tabsel).Minimum = current.TimeOfDay.TotalSeconds 'set progressbar minimum
+            pb(tabsel).Maximum = pb(tabsel).Minimum + (cd(tabsel) - current).TotalSeconds 'set progressbar maximum
             t(tabsel).Enabled = True
             'Down da down
             h(tabsel).Enabled = False
@@ -310,9 +313,9 @@ Partial Public Class main
     End Sub
 
     ''' <summary>
-    ''' Moving the pointer back over the tabs resumes Timer1.
+    ''' Moving the pointer back over the tabs, or off an up/down box, resumes Timer1.
     ''' </summary>
-    Private Sub Form1_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tab.MouseMove, tab1.MouseMove, tab2.MouseMove, tab3.MouseMove, tab4.MouseMove, tab5.MouseMove, tab6.MouseMove
+    Private Sub Form1_MouseMove(sender As Object, e As System.EventArgs) Handles tab.MouseMove, tab1.MouseMove, tab2.MouseMove, tab3.MouseMove, tab4.MouseMove, tab5.MouseMove, tab6.MouseMove, s1.MouseLeave, s2.MouseLeave, s3.MouseLeave, s4.MouseLeave, s5.MouseLeave, s6.MouseLeave, m1.MouseLeave, m2.MouseLeave, m3.MouseLeave, m4.MouseLeave, m5.MouseLeave, m6.MouseLeave, h1.MouseLeave, h2.MouseLeave, h3.MouseLeave, h4.MouseLeave, h5.MouseLeave, h6.MouseLeave
         'Re-start the timer
         Timer1.Enabled = True
     End Sub
@@ -324,9 +327,8 @@ Partial Public Class main
             .InitialDirectory = System.Windows.Forms.Application.StartupPath & "\Sounds"
             .Title = lopensoundtitle
             .Filter = lopensoundfilter + " (*.wav;*.mp3;*.wma;*.ogg)|*.wav;*.mp3;*.wma;*.ogg"
-            ' The dialog result is not checked. After Cancel, FileName keeps its previous value,
-            ' which is empty if no file was chosen yet, and btnstart then refuses to start.
-            .ShowDialog()
+            ' After Cancel the tab keeps its sound; with none chosen yet, btnstart refuses to start.
+            If .ShowDialog() <> DialogResult.OK Then Exit Sub
             soundurl(tabsel) = .FileName
             mp(tabsel).URL = soundurl(tabsel)
             mp(tabsel).Ctlcontrols.stop()
@@ -341,9 +343,9 @@ Partial Public Class main
     End Sub
 
     Private Sub timecount(ByVal index As Integer)
-        ' The alarm branch runs only on a tick where Value equals Maximum exactly. Every other
-        ' tick just refreshes the bar and the clock.
-        If pb(index).Value = pb(index).Maximum Then
+        ' The alarm branch runs on the first tick at or after the end time. Every other tick just
+        ' refreshes the bar and the clock.
+        If current >= cd(index) Then
             ' The count goes up before the mode is checked. With 3 in txtloop, the sound plays 3
             ' times before the reset, because the third alarm makes the count reach 3.
             nloop(index) += 1 'Count the loops for down type loops
@@ -353,13 +355,12 @@ Partial Public Class main
             If cboloop(index).Text = "Loop" Then
                 started(index) = True
                 cd(index) = current.AddSeconds(s(index).Text).AddMinutes(m(index).Text).AddHours(h(index).Text)
-                pb(index).Minimum = current.ToLongTimeString.Replace(":", "")
-                pb(index).Maximum = cd(index).ToLongTimeString.Replace(":", "")
+                pb(index).Minimum = current.TimeOfDay.TotalSeconds
+                pb(index).Maximum = pb(index).Minimum + (cd(index) - current).TotalSeconds
                 t(index).Enabled = True
             ElseIf cboloop(index).Text = "N° Loops" Then
-                ' CInt throws if txtloop does not hold a number, and this routine has no error
-                ' handler.
-                If nloop(index) >= CInt(txtloop(index).Text) Then
+                ' Val reads an empty or non-numeric txtloop as 0, so the alarm then plays once.
+                If nloop(index) >= Val(txtloop(index).Text) Then
                     'All loops done! Reset...
                     nloop(index) = 0
                     started(index) = False
@@ -381,8 +382,8 @@ Partial Public Class main
                 Else
                     started(index) = True
                     cd(index) = current.AddSeconds(s(index).Text).AddMinutes(m(index).Text).AddHours(h(index).Text)
-                    pb(index).Minimum = current.ToLongTimeString.Replace(":", "")
-                    pb(index).Maximum = cd(index).ToLongTimeString.Replace(":", "")
+                    pb(index).Minimum = current.TimeOfDay.TotalSeconds
+                    pb(index).Maximum = pb(index).Minimum + (cd(index) - current).TotalSeconds
                     t(index).Enabled = True
                 End If
             Else
@@ -407,12 +408,12 @@ Partial Public Class main
                 btnsound(index).Enabled = True
             End If
         Else
-            ' Value is the current time in the same packed form as Minimum and Maximum, so the bar
-            ' fills as the clock nears the end time.
-            pb(index).Value = current.ToLongTimeString.Replace(":", "")
-            ' The remaining time is the end time minus the current hours, minutes and seconds. For
-            ' example, 14:07:00 minus 14:05:30 shows 00:01:30.
-            clock(index).Text = cd(index).AddSeconds(0 - current.Second).AddMinutes(0 - current.Minute).AddHours(0 - current.Hour)
+            ' Value is Maximum less the whole seconds left, so the bar fills as the clock nears the
+            ' end time.
+            pb(index).Value = pb(index).Maximum - Int((cd(index) - current).TotalSeconds)
+            ' The remaining time is the end time minus the current time. For example, 14:07:00
+            ' minus 14:05:30 shows 00:01:30.
+            clock(index).Text = (cd(index) - current).ToString("hh\:mm\:ss")
         End If
     End Sub
 

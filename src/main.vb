@@ -44,7 +44,7 @@ Partial Public Class main
     Dim mp As New List(Of AxWMPLib.AxWindowsMediaPlayer)
 
     'vars
-    Dim current As DateTime = CDate(TimeString)
+    Dim current As DateTime = Now
     ''' <summary>
     ''' Each slot holds DateTime.MinValue until it is set. Code that reads a slot before it is
     ''' assigned will see that value.

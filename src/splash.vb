@@ -116,13 +116,13 @@ Public Class splash
             End If
 
         ElseIf nstep = 6 Then
-            lblloading.Text = "Loading Registry Key: HKey_LOCAL_MACHINE\SOFTWARE"
-            Key(0) = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE", True)
-            ' The step stays at 6 after the key is created. The next tick reopens it and only then
-            ' moves on.
+            lblloading.Text = "Loading Registry Key: HKey_CURRENT_USER\SOFTWARE"
+            Key(0) = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("SOFTWARE", True)
+            ' The step stays at 6 after the key is created and closed. The next tick reopens it and
+            ' only then moves on.
             If Key(0) Is Nothing Then
-                lblloading.Text = "Creating Registry Key: HKey_LOCAL_MACHINE\SOFTWARE"
-                Key(0) = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree)
+                lblloading.Text = "Creating Registry Key: HKey_CURRENT_USER\SOFTWARE"
+                Microsoft.Win32.Registry.CurrentUser.CreateSubKey("SOFTWARE", Microsoft.Win32.RegistryKeyPermissionCheck.ReadWriteSubTree).Close()
             Else : nstep += 1
             End If
 
@@ -131,7 +131,7 @@ Public Class splash
             Key(1) = Key(0).OpenSubKey("ZENNELIX Alarm after CountDown", True)
             If Key(1) Is Nothing Then
                 lblloading.Text = "Creating Registry Key: ...\SOFTWARE\ZENNELIX Alarm after CountDown"
-                Key(1) = Key(0).CreateSubKey("ZENNELIX Alarm after CountDown")
+                Key(0).CreateSubKey("ZENNELIX Alarm after CountDown").Close()
             Else : nstep += 1
             End If
         ElseIf nstep = 8 Then
@@ -139,35 +139,35 @@ Public Class splash
             Key(2) = Key(1).OpenSubKey("Settings", True)
             If Key(2) Is Nothing Then
                 lblloading.Text = "Creating Registry Key: ...\...\Settings"
-                Key(2) = Key(1).CreateSubKey("Settings")
+                Key(1).CreateSubKey("Settings").Close()
             Else : nstep += 1
             End If
 
         ElseIf nstep = 9 Then
-            lblloading.Text = "Loading Registry Key: HKey_LOCAL_MACHINE\...\Language"
+            lblloading.Text = "Loading Registry Key: HKey_CURRENT_USER\...\Language"
             k(0) = Key(2).GetValue("Language")
             ' GetValue returns Nothing for a missing value, and Nothing compares equal to "" here.
             ' So missing and empty values both get the default.
             If k(0) = "" Then
-                lblloading.Text = "Creating Registry Key: HKey_LOCAL_MACHINE\...\Language"
+                lblloading.Text = "Creating Registry Key: HKey_CURRENT_USER\...\Language"
                 Key(2).SetValue("Language", "English")
             Else : nstep += 1
             End If
 
         ElseIf nstep = 10 Then
-            lblloading.Text = "Loading Registry Key: HKey_LOCAL_MACHINE\...\Theme"
+            lblloading.Text = "Loading Registry Key: HKey_CURRENT_USER\...\Theme"
             k(1) = Key(2).GetValue("Theme")
             If k(1) = "" Then
-                lblloading.Text = "Creating Registry Key: HKey_LOCAL_MACHINE\...\Theme"
+                lblloading.Text = "Creating Registry Key: HKey_CURRENT_USER\...\Theme"
                 Key(2).SetValue("Theme", "LunaSilver")
             Else : nstep += 1
             End If
 
         ElseIf nstep = 11 Then
-            lblloading.Text = "Loading Registry Key: HKey_LOCAL_MACHINE\...\Updates"
+            lblloading.Text = "Loading Registry Key: HKey_CURRENT_USER\...\Updates"
             k(1) = Key(2).GetValue("Updates")
             If k(1) = "" Then
-                lblloading.Text = "Creating Registry Key: HKey_LOCAL_MACHINE\...\Updates"
+                lblloading.Text = "Creating Registry Key: HKey_CURRENT_USER\...\Updates"
                 ' The Boolean is stored as the string "False" and converted back at step 12.
                 Key(2).SetValue("Updates", False)
             Else : nstep += 1
@@ -210,7 +210,7 @@ Public Class splash
                 lblloading.Text = "Checking for Updates"
                 Try
                     data = client.DownloadString("http://timer-app.example/version.txt")
-                    If data > My.Application.Info.Version.ToString Then
+                    If New Version(data.Trim) > My.Application.Info.Version Then
                         If MsgBox(lupdateavailable, MsgBoxStyle.YesNo + MsgBoxStyle.Information, lupdtext) = MsgBoxResult.Yes Then
                             ' Closing here skips main.Show, and spl marks this way out.
                             spl = True
@@ -219,6 +219,10 @@ Public Class splash
                                 Me.Close()
                             Catch ex As System.ComponentModel.Win32Exception
                                 MessageBox.Show("Unable to open website.", My.Application.Info.Title, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                ' Startup goes on to main, as after No.
+                                spl = False
+                                Timer1.Enabled = True
+                                nstep += 1
                             End Try
                         Else
                             Timer1.Enabled = True
@@ -229,7 +233,8 @@ Public Class splash
                         nstep += 1
                     End If
                 Catch ex As Exception
-                    ' Any download failure just continues startup without an update.
+                    ' Any download failure, or text that is not a version, just continues startup
+                    ' without an update.
                     Timer1.Enabled = True
                     nstep += 1
                 End Try
@@ -239,6 +244,7 @@ Public Class splash
             End If
         ElseIf nstep = 15 Then
             lblloading.Text = "Starting Program"
+            Key(2).Close() : Key(1).Close() : Key(0).Close()
             main.Show()
             Me.Close()
 

@@ -81,6 +81,7 @@ Namespace Qios.DevSuite.Components
             Controls.Add(Box)
             AddHandler Box.TextChanged, Sub() OnTextChanged(EventArgs.Empty)
             AddHandler Box.MouseMove, Sub(sender, e) OnMouseMove(e)
+            AddHandler Box.MouseLeave, AddressOf PartMouseLeave
         End Sub
 
         <Browsable(True)>
@@ -116,9 +117,15 @@ Namespace Qios.DevSuite.Components
         Protected Function AddButton(text As String, dock As DockStyle, parent As Control) As Button
             Dim b As New Button With {.Text = text, .Dock = dock, .Width = 16, .FlatStyle = FlatStyle.Flat, .Font = New Font(Font.FontFamily, 5), .TabStop = False}
             AddHandler b.MouseMove, Sub(sender, e) OnMouseMove(e)
+            AddHandler b.MouseLeave, AddressOf PartMouseLeave
             parent.Controls.Add(b)
             Return b
         End Function
+
+        ''' <summary>The pointer leaves the box when it leaves one of its parts for outside the box.</summary>
+        Private Sub PartMouseLeave(sender As Object, e As EventArgs)
+            If Not ClientRectangle.Contains(PointToClient(Cursor.Position)) Then OnMouseLeave(e)
+        End Sub
     End Class
 
     ''' <summary>Picks one of Items from a drop-down; DropDownList keeps the text to the items.</summary>

@@ -7,15 +7,19 @@ Public Class CountdownTests
         main.cboloop1.Text = mode
         main.txtloop1.Text = loops
         main.opensound.FileName = IO.Path.Combine(Store, "alarm.wav")
-        Answer = DialogResult.Cancel
+        IO.Directory.CreateDirectory(Store)
+        IO.File.WriteAllText(main.opensound.FileName, "")
         main.btnsound1.PerformClick()
         Assert.True(WaitFor(Function() main.btnstart.Enabled))
         Choose(main.QRibbonCaption1.Items, "Start Selected CountDown")
     End Sub
 
-    <Fact>
-    Sub ACountdownCountsDownPlaysOnceAndResets()
+    <Theory>
+    <InlineData("")>
+    <InlineData("en-US")>
+    Sub ACountdownCountsDownPlaysOnceAndResets(culture As String)
         Run(Sub()
+                Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(culture)
                 Dim main = StartProgram()
                 Arm(main, "02", "NONE")
                 Assert.True(main.t1.Enabled)
@@ -28,6 +32,11 @@ Public Class CountdownTests
                 Assert.Equal(0, main.pb1.Value)
                 Assert.True(main.h1.Enabled)
                 Assert.False(main.txtloop1.Enabled)
+                ' A busy moment over the end second delays the ticks past it; the alarm still plays.
+                Arm(main, "01", "NONE")
+                Thread.Sleep(2500)
+                Assert.True(WaitFor(Function() main.mp1.playState = WMPPlayState.wmppsPlaying))
+                Assert.True(WaitFor(Function() Not main.t1.Enabled))
             End Sub)
     End Sub
 
@@ -55,6 +64,19 @@ Public Class CountdownTests
                 Assert.True(WaitFor(Function() Not main.t1.Enabled, 4))
                 Assert.Equal("00:00:00", main.clock1.Text)
                 Assert.True(main.txtloop1.Enabled)
+                ' Stopped after one alarm and started again, it plays the given number again.
+                Arm(main, "01", "N° Loops", "2")
+                Assert.True(WaitFor(Function() main.mp1.playState = WMPPlayState.wmppsPlaying))
+                Choose(main.QRibbonCaption1.Items, "Stop Selected CountDown")
+                Arm(main, "01", "N° Loops", "2")
+                Dim firstEnd = main.pb1.Maximum
+                Assert.True(WaitFor(Function() main.pb1.Maximum > firstEnd))
+                Assert.True(main.t1.Enabled)
+                Assert.True(WaitFor(Function() Not main.t1.Enabled, 4))
+                ' An empty count plays once.
+                Arm(main, "01", "N° Loops", "")
+                Assert.True(WaitFor(Function() main.mp1.playState = WMPPlayState.wmppsPlaying))
+                Assert.True(WaitFor(Function() Not main.t1.Enabled))
             End Sub)
     End Sub
 
@@ -64,6 +86,13 @@ Public Class CountdownTests
                 Dim main = StartProgram()
                 Arm(main, "00", "NONE")
                 Assert.Contains(Global.SyreTix.publicvars.ltime, Messages)
+                ' An empty box counts as 0: the minute alone starts it.
+                main.s1.Text = ""
+                main.m1.Text = "01"
+                Choose(main.QRibbonCaption1.Items, "Start Selected CountDown")
+                Assert.True(main.t1.Enabled)
+                Assert.True(WaitFor(Function() main.btnstop.Enabled))
+                Choose(main.QRibbonCaption1.Items, "Stop Selected CountDown")
                 main.s1.Text = "05"
                 main.opensound.FileName = ""
                 main.tab.SelectedTab = main.tab2
@@ -102,7 +131,7 @@ Public Class CountdownTests
                 main.ckenabled1.Checked = False
                 Assert.True(WaitFor(Function() main.mp1.playState = WMPPlayState.wmppsStopped))
                 Assert.True(WaitFor(Function() Not main.h1.Enabled))
-                Assert.False(main.btnsound1.Enabled Or main.btnstart.Enabled Or main.btnstop.Enabled Or main.mp1.Ctlenabled)
+                Assert.False(main.t1.Enabled Or main.btnsound1.Enabled Or main.btnstart.Enabled Or main.btnstop.Enabled Or main.mp1.Ctlenabled)
                 Assert.Equal("Status: Disabled", main.status.Text)
             End Sub)
     End Sub
@@ -120,6 +149,12 @@ Public Class CountdownTests
                 Assert.True(WaitFor(Function() main.h3.Text = "24" And main.m3.Text = "59" And main.s3.Text = "59"))
                 Assert.Equal("Status: Enabled", main.status.Text)
                 Assert.Equal("Action: Stopped", main.action.Text)
+                ' Over an up/down box the timer pauses; leaving it for another control resumes it.
+                Cursor.Position = main.s3.PointToScreen(New Point(5, 5))
+                Assert.True(WaitFor(Function() Not main.Timer1.Enabled))
+                Cursor.Position = main.clock3.PointToScreen(New Point(5, 5))
+                Assert.True(WaitFor(Function() main.Timer1.Enabled))
+                Cursor.Position = Point.Empty
                 main.tab.SelectedTab = main.tab4
                 Assert.Equal("Selected: CountDown 4", main.selected.Text)
                 Assert.True(WaitFor(Function() main.status.Text = "Status: Disabled"))

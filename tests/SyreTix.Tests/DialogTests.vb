@@ -33,6 +33,7 @@ Public Class DialogTests
     <Theory>
     <InlineData("9.9.9.9", True)>
     <InlineData("1.0.0.0", False)>
+    <InlineData("1.0.0.0" & vbLf, False)>
     Sub TheStartUpCheckAsksOnlyForANewerVersion(served As String, asks As Boolean)
         WithSite(served, Sub() Run(Sub()
                     Answer = DialogResult.No

@@ -1,7 +1,8 @@
 ''' <summary>
 ''' Runs the program's forms for the tests on one thread with a message loop, as the program
 ''' does: its default form instances belong to the thread that first uses them. The settings
-''' store is a folder of the test run's own, and every modal dialog is answered and recorded.
+''' store is in the home folder that tests/run gives the test run, and every modal dialog is
+''' answered and recorded.
 ''' </summary>
 Module Program
     Public ReadOnly Store As String = IO.Path.Combine(IO.Path.GetTempPath(), "syretix-tests-" & Guid.NewGuid().ToString("N"))
@@ -17,7 +18,6 @@ Module Program
     End Property
 
     Private Function StartUiThread() As Thread
-        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", Store)
         IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "Languages", "Testish.lngx"),
             "<Language><Info><Lang>Testish</Lang></Info><Main><Enabled>On duty</Enabled><Selected>Chosen:</Selected></Main></Language>")
         Dim t As New Thread(AddressOf Pump)
@@ -42,7 +42,8 @@ Module Program
             If f.Modal AndAlso f.Visible Then
                 Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                f.DialogResult = Answer
+                ' A file dialog gives OK only through its own Open button.
+                If Answer = DialogResult.OK AndAlso f.GetType().DeclaringType Is GetType(CommonDialog) Then f.AcceptButton.PerformClick() Else f.DialogResult = Answer
             End If
         Next
     End Sub
@@ -73,10 +74,11 @@ Module Program
         Global.SyreTix.publicvars.spl = False
         Messages.Clear()
         Answer = DialogResult.OK
+        Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.InvariantCulture
         Environment.CurrentDirectory = Application.StartupPath
-        Registry.LocalMachine.CreateSubKey("SOFTWARE").DeleteSubKeyTree("ZENNELIX Alarm after CountDown", False)
+        Registry.CurrentUser.CreateSubKey("SOFTWARE").DeleteSubKeyTree("ZENNELIX Alarm after CountDown", False)
         If settings IsNot Nothing Then
-            Dim key = Registry.LocalMachine.CreateSubKey("SOFTWARE\ZENNELIX Alarm after CountDown\Settings")
+            Dim key = Registry.CurrentUser.CreateSubKey("SOFTWARE\ZENNELIX Alarm after CountDown\Settings")
             For i = 0 To settings.Length - 1 Step 2
                 key.SetValue(settings(i), settings(i + 1))
             Next
@@ -133,7 +135,7 @@ Module Program
     ''' <summary>Runs a test against the update-site stand-in serving that version, as the proxy.</summary>
     Sub WithSite(version As String, test As Action)
         Dim port = FreePort()
-        Dim site = Process.Start(New ProcessStartInfo("mono", "UpdateSite.exe " & port & " " & version) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Application.StartupPath})
+        Dim site = Process.Start(New ProcessStartInfo("mono", "UpdateSite.exe " & port & " """ & version & """") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True, .WorkingDirectory = Application.StartupPath})
         Try
             site.StandardOutput.ReadLine()
             Net.WebRequest.DefaultWebProxy = New Net.WebProxy("127.0.0.1", port)
@@ -151,6 +153,6 @@ Module Program
     End Function
 
     Function Setting(name As String) As Object
-        Return Registry.LocalMachine.OpenSubKey("SOFTWARE\ZENNELIX Alarm after CountDown\Settings").GetValue(name)
+        Return Registry.CurrentUser.OpenSubKey("SOFTWARE\ZENNELIX Alarm after CountDown\Settings").GetValue(name)
     End Function
 End Module

@@ -52,7 +52,7 @@ Public Class StartTests
                 WaitFor(Function() False, 1)
                 Assert.Null(Open(Of Global.SyreTix.main)())
                 Assert.Contains(Messages, Function(m) m.Contains(message))
-                Assert.Null(Registry.LocalMachine.OpenSubKey("SOFTWARE\ZENNELIX Alarm after CountDown"))
+                Assert.Null(Registry.CurrentUser.OpenSubKey("SOFTWARE\ZENNELIX Alarm after CountDown"))
             End Sub)
     End Sub
 
