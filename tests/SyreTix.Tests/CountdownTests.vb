@@ -7,8 +7,6 @@ Public Class CountdownTests
         main.cboloop1.Text = mode
         main.txtloop1.Text = loops
         main.opensound.FileName = IO.Path.Combine(Store, "alarm.wav")
-        IO.Directory.CreateDirectory(Store)
-        IO.File.WriteAllText(main.opensound.FileName, "")
         main.btnsound1.PerformClick()
         Assert.True(WaitFor(Function() main.btnstart.Enabled))
         Choose(main.QRibbonCaption1.Items, "Start Selected CountDown")

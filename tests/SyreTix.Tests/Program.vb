@@ -20,6 +20,9 @@ Module Program
     Private Function StartUiThread() As Thread
         IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "Languages", "Testish.lngx"),
             "<Language><Info><Lang>Testish</Lang></Info><Main><Enabled>On duty</Enabled><Selected>Chosen:</Selected></Main></Language>")
+        ' The sound that the countdown tests choose: empty, so the player plays it until stopped.
+        IO.Directory.CreateDirectory(Store)
+        IO.File.WriteAllText(IO.Path.Combine(Store, "alarm.wav"), "")
         Dim t As New Thread(AddressOf Pump)
         t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
