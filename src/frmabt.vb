@@ -42,9 +42,7 @@ Public Class frmabt
     End Sub
 
     Private Sub QButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QButton1.Click
-        ' False counts as 0 here, so the style is 64, MsgBoxStyle.Information with only an OK
-        ' button.
-        MsgBox("Language " & labtlang & " for ZENNELIX Alarm after CountDown" & vbCrLf & "Lang Version: " & labtversion & " - Date: " & labtdate & vbCrLf & "Author: " & labtauthor & vbCrLf & "WebSite: " & labtwebsite & " - eMail: " & labtemail, False + 64, "Language Info")
+        MsgBox("Language " & labtlang & " for ZENNELIX Alarm after CountDown" & vbCrLf & "Lang Version: " & labtversion & " - Date: " & labtdate & vbCrLf & "Author: " & labtauthor & vbCrLf & "WebSite: " & labtwebsite & " - eMail: " & labtemail, MsgBoxStyle.Information, "Language Info")
 
     End Sub
 

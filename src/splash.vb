@@ -56,7 +56,7 @@ Public Class splash
                 ' The timer stops before the message box because the box's message loop would keep
                 ' delivering ticks.
                 Timer1.Enabled = False
-                MsgBox("FATAL ERROR!!!" & Chr(13) & Chr(10) & "'" & file & "' is missing!" & Chr(13) & Chr(10) & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
+                MsgBox("FATAL ERROR!!!" & vbCrLf & "'" & file & "' is missing!" & vbCrLf & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
                 Me.Close()
             End If
         ElseIf nstep = 1 Then
@@ -67,7 +67,7 @@ Public Class splash
                 nstep += 1
             Else
                 Timer1.Enabled = False
-                MsgBox("FATAL ERROR!!!" & Chr(13) & Chr(10) & "'" & file & "' is missing!" & Chr(13) & Chr(10) & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
+                MsgBox("FATAL ERROR!!!" & vbCrLf & "'" & file & "' is missing!" & vbCrLf & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
                 Me.Close()
             End If
         ElseIf nstep = 2 Then
@@ -78,7 +78,7 @@ Public Class splash
                 nstep += 1
             Else
                 Timer1.Enabled = False
-                MsgBox("FATAL ERROR!!!" & Chr(13) & Chr(10) & "'" & file & "' is missing!" & Chr(13) & Chr(10) & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
+                MsgBox("FATAL ERROR!!!" & vbCrLf & "'" & file & "' is missing!" & vbCrLf & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
                 Me.Close()
             End If
         ElseIf nstep = 3 Then
@@ -89,7 +89,7 @@ Public Class splash
                 nstep += 1
             Else
                 Timer1.Enabled = False
-                MsgBox("FATAL ERROR!!!" & Chr(13) & Chr(10) & "'" & file & "' is missing!" & Chr(13) & Chr(10) & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
+                MsgBox("FATAL ERROR!!!" & vbCrLf & "'" & file & "' is missing!" & vbCrLf & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
                 Me.Close()
             End If
         ElseIf nstep = 4 Then
@@ -100,7 +100,7 @@ Public Class splash
                 nstep += 1
             Else
                 Timer1.Enabled = False
-                MsgBox("FATAL ERROR!!!" & Chr(13) & Chr(10) & "The '" & file & "' directory is missing!" & Chr(13) & Chr(10) & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
+                MsgBox("FATAL ERROR!!!" & vbCrLf & "The '" & file & "' directory is missing!" & vbCrLf & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
                 Me.Close()
             End If
         ElseIf nstep = 5 Then
@@ -111,7 +111,7 @@ Public Class splash
                 nstep += 1
             Else
                 Timer1.Enabled = False
-                MsgBox("FATAL ERROR!!!" & Chr(13) & Chr(10) & "'" & file & "' is missing!" & Chr(13) & Chr(10) & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
+                MsgBox("FATAL ERROR!!!" & vbCrLf & "'" & file & "' is missing!" & vbCrLf & "Reinstall the application to make it work", MsgBoxStyle.Critical, "FATAL ERROR")
                 Me.Close()
             End If
 
