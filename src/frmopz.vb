@@ -98,8 +98,7 @@ Public Class frmopz
         ' Each .lngx file name, without its extension, becomes a language entry. A missing
         ' Languages folder makes GetFiles throw.
         For Each file As String In Directory.GetFiles(exepath & "\Languages\", "*.lngx")
-            Dim repl As String = Path.GetFileNameWithoutExtension(file)
-            cbolang.Items.Add(repl)
+            cbolang.Items.Add(Path.GetFileNameWithoutExtension(file))
         Next
     End Sub
 

@@ -80,7 +80,7 @@ Partial Class frmupdate
         Me.btnupdate.ColorScheme.ButtonText.SetColor("VistaBlack", System.Drawing.Color.DarkGreen, False)
         Me.btnupdate.Configuration.FontDefinition = New Qios.DevSuite.Components.QFontDefinition(Nothing, True, False, False, False, -1.0!)
         Me.btnupdate.Enabled = False
-        Me.btnupdate.FontScope = CType(Qios.DevSuite.Components.QFontScope.Button, Qios.DevSuite.Components.QFontScope)
+        Me.btnupdate.FontScope = Qios.DevSuite.Components.QFontScope.Button
         Me.btnupdate.Image = Nothing
         Me.btnupdate.LocalFont = New System.Drawing.Font("Arial Black", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnupdate.Location = New System.Drawing.Point(12, 95)
