@@ -12,10 +12,7 @@ Public Class frmabt
         okbutton.Text = lok
     End Sub
     
-    ''' <summary>
-    ''' VB names are case-insensitive, so OKButton here binds the okbutton field.
-    ''' </summary>
-    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+    Private Sub okbutton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okbutton.Click
         Me.Close()
     End Sub
 

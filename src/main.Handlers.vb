@@ -315,7 +315,7 @@ Partial Public Class main
     ''' <summary>
     ''' Moving the pointer back over the tabs, or off an up/down box, resumes Timer1.
     ''' </summary>
-    Private Sub Form1_MouseMove(sender As Object, e As System.EventArgs) Handles tab.MouseMove, tab1.MouseMove, tab2.MouseMove, tab3.MouseMove, tab4.MouseMove, tab5.MouseMove, tab6.MouseMove, s1.MouseLeave, s2.MouseLeave, s3.MouseLeave, s4.MouseLeave, s5.MouseLeave, s6.MouseLeave, m1.MouseLeave, m2.MouseLeave, m3.MouseLeave, m4.MouseLeave, m5.MouseLeave, m6.MouseLeave, h1.MouseLeave, h2.MouseLeave, h3.MouseLeave, h4.MouseLeave, h5.MouseLeave, h6.MouseLeave
+    Private Sub tab_MouseMove(sender As Object, e As System.EventArgs) Handles tab.MouseMove, tab1.MouseMove, tab2.MouseMove, tab3.MouseMove, tab4.MouseMove, tab5.MouseMove, tab6.MouseMove, s1.MouseLeave, s2.MouseLeave, s3.MouseLeave, s4.MouseLeave, s5.MouseLeave, s6.MouseLeave, m1.MouseLeave, m2.MouseLeave, m3.MouseLeave, m4.MouseLeave, m5.MouseLeave, m6.MouseLeave, h1.MouseLeave, h2.MouseLeave, h3.MouseLeave, h4.MouseLeave, h5.MouseLeave, h6.MouseLeave
         'Re-start the timer
         Timer1.Enabled = True
     End Sub

@@ -9,7 +9,7 @@ Public Class splash
     ''' steps 6 to 8 must run in that order.
     ''' </summary>
     Private Key(2) As Microsoft.Win32.RegistryKey
-    Private k(2) As String
+    Private keyvalue(2) As String
     Private fileexist As Boolean
     Private file As String
 
@@ -145,10 +145,10 @@ Public Class splash
 
         ElseIf nstep = 9 Then
             lblloading.Text = "Loading Registry Key: HKey_CURRENT_USER\...\Language"
-            k(0) = Key(2).GetValue("Language")
+            keyvalue(0) = Key(2).GetValue("Language")
             ' GetValue returns Nothing for a missing value, and Nothing compares equal to "" here.
             ' So missing and empty values both get the default.
-            If k(0) = "" Then
+            If keyvalue(0) = "" Then
                 lblloading.Text = "Creating Registry Key: HKey_CURRENT_USER\...\Language"
                 Key(2).SetValue("Language", "English")
             Else : nstep += 1
@@ -156,8 +156,8 @@ Public Class splash
 
         ElseIf nstep = 10 Then
             lblloading.Text = "Loading Registry Key: HKey_CURRENT_USER\...\Theme"
-            k(1) = Key(2).GetValue("Theme")
-            If k(1) = "" Then
+            keyvalue(1) = Key(2).GetValue("Theme")
+            If keyvalue(1) = "" Then
                 lblloading.Text = "Creating Registry Key: HKey_CURRENT_USER\...\Theme"
                 Key(2).SetValue("Theme", "LunaSilver")
             Else : nstep += 1
@@ -165,8 +165,8 @@ Public Class splash
 
         ElseIf nstep = 11 Then
             lblloading.Text = "Loading Registry Key: HKey_CURRENT_USER\...\Updates"
-            k(1) = Key(2).GetValue("Updates")
-            If k(1) = "" Then
+            keyvalue(1) = Key(2).GetValue("Updates")
+            If keyvalue(1) = "" Then
                 lblloading.Text = "Creating Registry Key: HKey_CURRENT_USER\...\Updates"
                 ' The Boolean is stored as the string "False" and converted back at step 12.
                 Key(2).SetValue("Updates", False)
